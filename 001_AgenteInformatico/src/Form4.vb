@@ -38,7 +38,7 @@ Public Class Form4
 
     Private Sub CaricaFile()
         Dim objReader As System.IO.StreamReader
-        Dim MyFile As String = App_Path & "files/" & "frasi.txt"
+        Dim MyFile As String = App_Path & "Files/" & "frasi.txt"
 
 
         Try
@@ -120,14 +120,15 @@ Public Class Form4
                 .Width = 300
                 .Height = 300
                 .Show()
+                Application.DoEvents()
             End With
 
             Dim Graph As Graphics
             ' This drawing is not kept and disappears when the panel repaints.
             Graph = Panel3.CreateGraphics
-            Dim NomeMappa As String = App_Path & "Files\images\Max_Appr.png"
+            Dim NomeMappa As String = App_Path & "Files\Images\Max_Appr.png"
             Dim Rect As New RectangleF(0, 0, 300, 300)
-            Graph.DrawImage(Image.FromFile(NomeMappa), Rect)
+            Graph.DrawImage(Image.FromStream(IO.File.OpenRead(NomeMappa)), Rect)
             Graph.Dispose()
         End If
 

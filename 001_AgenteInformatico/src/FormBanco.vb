@@ -115,12 +115,12 @@ Public Class FormBanco
         Next
 
         Path = App_Path & "Files\Images\Spento.gif"
-        Pic1.Image = Image.FromFile(Path)
-        Pic2.Image = Image.FromFile(Path)
-        Pic4.Image = Image.FromFile(Path)
-        Pic8.Image = Image.FromFile(Path)
-        Pic16.Image = Image.FromFile(Path)
-        Pic32.Image = Image.FromFile(Path)
+        Pic1.Image = Image.FromStream(IO.File.OpenRead(Path))
+        Pic2.Image = Image.FromStream(IO.File.OpenRead(Path))
+        Pic4.Image = Image.FromStream(IO.File.OpenRead(Path))
+        Pic8.Image = Image.FromStream(IO.File.OpenRead(Path))
+        Pic16.Image = Image.FromStream(IO.File.OpenRead(Path))
+        Pic32.Image = Image.FromStream(IO.File.OpenRead(Path))
 
         Dim k As Integer
         For k = 0 To 5
@@ -160,11 +160,12 @@ Public Class FormBanco
                 .Width = 300
                 .Height = 300
                 .Show()
+                Application.DoEvents()
             End With
             g = Panel3.CreateGraphics
-            Dim P1 As String = App_Path & "Files\images\Max_Appr.png"
+            Dim P1 As String = App_Path & "Files\Images\Max_Appr.png"
             Dim rec1 As New RectangleF(0, 0, 300, 300)
-            g.DrawImage(Image.FromFile(P1), rec1)
+            g.DrawImage(Image.FromStream(IO.File.OpenRead(P1)), rec1)
             g.Dispose()
             Approved(1) = True
             Dim f As New FrmMain
@@ -188,7 +189,7 @@ Public Class FormBanco
             Indice = MyRand.Next(DaiRiga.Length - 1)
             ' The upper bound is excluded, so the price runs from DaiMin to DaiMax - 1.
             Price = MyRand.Next(DaiMin(Indice), DaiMax(Indice))
-            Oggetto_da_acquistare.Image = Image.FromFile(App_Path & "Files\Images\oggetti\" & DaiImage(Indice))
+            Oggetto_da_acquistare.Image = Image.FromStream(IO.File.OpenRead(App_Path & "Files\Images\Oggetti\" & DaiImage(Indice)))
 
 
             Dim gr As Graphics = PicPrice.CreateGraphics
@@ -304,17 +305,17 @@ Public Class FormBanco
         Dim Path As String = App_Path & "Files\Images\Acceso.gif"
         Select Case sender.tag
             Case 5
-                Pic32.Image = Image.FromFile(Path)
+                Pic32.Image = Image.FromStream(IO.File.OpenRead(Path))
             Case 4
-                Pic16.Image = Image.FromFile(Path)
+                Pic16.Image = Image.FromStream(IO.File.OpenRead(Path))
             Case 3
-                Pic8.Image = Image.FromFile(Path)
+                Pic8.Image = Image.FromStream(IO.File.OpenRead(Path))
             Case 2
-                Pic4.Image = Image.FromFile(Path)
+                Pic4.Image = Image.FromStream(IO.File.OpenRead(Path))
             Case 1
-                Pic2.Image = Image.FromFile(Path)
+                Pic2.Image = Image.FromStream(IO.File.OpenRead(Path))
             Case 0
-                Pic1.Image = Image.FromFile(Path)
+                Pic1.Image = Image.FromStream(IO.File.OpenRead(Path))
         End Select
 
     End Sub

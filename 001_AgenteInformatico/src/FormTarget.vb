@@ -180,8 +180,8 @@ Partial Public Class FormTarget
                     PicAc4.Hide()
                     Me.Button1.Enabled = False
 
-                    ' errato counts all wrong picks over the eight targets. Only 0, 1 and 3 have
-                    ' their own messages, so 2 and anything above 3 fall to Case Else.
+                    ' errato counts all wrong picks over the eight targets: 0 and 1 pass, 2 and 3
+                    ' get the advice to repeat, anything above 3 falls to Case Else.
                     Select Case errato
                         Case 0
                             M_String = "Complimenti, hai superato la prova da vero campione!"
@@ -196,14 +196,15 @@ Partial Public Class FormTarget
                                 .Width = 250
                                 .Height = 250
                                 .Show()
+                                Application.DoEvents()
                             End With
                             ' Panel3 was enlarged to 250 by 250 above so the 230 by 230 image
                             ' fits. Like all CreateGraphics drawing, it disappears on the next
                             ' repaint.
                             Dim g As Graphics = Panel3.CreateGraphics
-                            Dim intsingle As String = App_Path & "Files\images\Max_Appr.png"
+                            Dim intsingle As String = App_Path & "Files\Images\Max_Appr.png"
                             Dim rectang As New RectangleF(0, 0, 230, 230)
-                            g.DrawImage(Image.FromFile(intsingle), rectang)
+                            g.DrawImage(Image.FromStream(IO.File.OpenRead(intsingle)), rectang)
                             g.Dispose()
                             Approved(0) = True
                             Dim prova As FrmMain = New FrmMain
@@ -221,17 +222,18 @@ Partial Public Class FormTarget
                                 .Width = 250
                                 .Height = 250
                                 .Show()
+                                Application.DoEvents()
                             End With
                             Dim g As Graphics = Panel3.CreateGraphics
-                            Dim intsingle As String = App_Path & "Files\images\Max_Appr.png"
+                            Dim intsingle As String = App_Path & "Files\Images\Max_Appr.png"
                             Dim rectang As New RectangleF(0, 0, 230, 230)
-                            g.DrawImage(Image.FromFile(intsingle), rectang)
+                            g.DrawImage(Image.FromStream(IO.File.OpenRead(intsingle)), rectang)
                             g.Dispose()
                             Approved(0) = True
                             Dim prova As FrmMain = New FrmMain
                             prova.Button1.Invalidate()
 
-                        Case 3
+                        Case 2, 3
                             M_String = "Hai superato la prova, ma ti consiglio di ripeterla  ..."
                             MonitorLbl.Text = M_String
                         Case Else
