@@ -23,6 +23,22 @@ Module Aiuti
         Return oggetto.GetType().GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(oggetto)
     End Function
 
+    ''' <summary>Runs an action that opens message boxes, and answers each box with OK.</summary>
+    Sub ConOk(ByVal azione As Action)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                   box.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            azione()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
     ''' <summary>Runs the message loop for a while, so that timers tick.</summary>
     Sub Attendi(ByVal ms As Integer)
         Dim fine As Date = Now.AddMilliseconds(ms)

@@ -35,4 +35,23 @@ Public Class Form4Tests
             Assert.Equal("Aè", MyFrase)
         End Using
     End Sub
+
+    <Fact>
+    Sub WithoutTheSentencesFileTheFormOpensWithAnEmptySentenceAndPrints()
+        Approved(2) = False
+        Dim frasi As String = App_Path & "Files/frasi.txt"
+        IO.File.Move(frasi, frasi & ".via")
+        Try
+            Using f As New Form4
+                ConOk(AddressOf f.Show)
+                Assert.Equal("", f.TextBox1.Text)
+                Imposta(f, 65)
+                f.Button8.PerformClick()
+                Assert.Equal("A", f.Display.Text)
+                Assert.False(Approved(2))
+            End Using
+        Finally
+            IO.File.Move(frasi & ".via", frasi)
+        End Try
+    End Sub
 End Class

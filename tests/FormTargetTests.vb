@@ -30,10 +30,18 @@ Public Class FormTargetTests
     <Fact>
     Sub EightTargetsFoundWithoutErrorsPassTheTest()
         Approved(0) = False
+        Dim elenco As String = App_Path & "Files/Targets.txt"
+        Dim testo As String = IO.File.ReadAllText(elenco)
+        Dim nomi() As String = testo.Split(New Char() {}, StringSplitOptions.RemoveEmptyEntries)
         Using f As New FormTarget
-            f.Show()
+            Try
+                ' The same list with Windows line breaks.
+                IO.File.WriteAllText(elenco, testo.Replace(vbLf, vbCrLf))
+                f.Show()
+            Finally
+                IO.File.WriteAllText(elenco, testo)
+            End Try
             f.Button1.PerformClick()
-            Dim nomi() As String = IO.File.ReadAllText(App_Path & "Files/Targets.txt").Split()
             Assert.Equal(8, f.ListBox1.Items.Count)
             For i As Integer = 0 To 7
                 Assert.StartsWith(i & "-", f.ListBox1.Items(i))
@@ -46,6 +54,27 @@ Public Class FormTargetTests
             Assert.Equal(0, errato)
             Assert.StartsWith("Complimenti", f.MonitorLbl.Text)
             Assert.True(Approved(0))
+
+            ' The pointer leaving the list after the game leaves the button off.
+            GetType(Control).GetMethod("OnMouseLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ListBox1, {EventArgs.Empty})
+            f.Button1.PerformClick()
+            Assert.StartsWith("Complimenti", f.MonitorLbl.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub ANewGameFromTheMenuInTheMiddleOfARoundGivesANewTarget()
+        Using f As New FormTarget
+            f.Show()
+            f.Button1.PerformClick()
+            f.MenuItem1.PerformClick()
+            f.Button1.PerformClick()
+            Assert.Equal("CONFERMA", f.Button1.Text)
+            Assert.Equal(0, errato)
+            Assert.Equal(Campo(f, "NumTarget"), Acceso(f))
+
+            TrovaTutti(f)
+            Assert.StartsWith("Complimenti", f.MonitorLbl.Text)
         End Using
     End Sub
 

@@ -25,6 +25,10 @@ Public Class FrmMainTests
             f.Show()
             Approved(0) = True
             Approved(1) = True
+            ' The badges are drawn without keeping their file open.
+            f.Refresh()
+            Attendi(300)
+            IO.File.Open(App_Path & "Files/Images/approved.png", FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
             f.MenuItem3.PerformClick()
             Dim file As String = Path.Combine(App_Path, "Files", "Report", Format(Date.Now, "d MMM yy"), "Mario_Rossi_.txt")
             Dim righe() As String = IO.File.ReadAllLines(file)

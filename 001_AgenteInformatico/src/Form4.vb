@@ -46,6 +46,7 @@ Public Class Form4
             Frasi = objReader.ReadToEnd()
         Catch ex As Exception
             MsgBox("Al momento il file è vuoto")
+            Frasi = ""
         Finally
             ' The reader is closed even when reading fails.
             If Not objReader Is Nothing Then
@@ -75,8 +76,8 @@ Public Class Form4
         Emboss(Display.Text)
         Dim passo As Integer
         ' Integer pixels per typed character; a 248-pixel gauge and a 20-character sentence give
-        ' 12.4, stored as 12.
-        passo = PicLevel.Height / StepLevel
+        ' 12.4, stored as 12. An empty sentence counts as one character, so any text fills it.
+        passo = PicLevel.Height / Math.Max(StepLevel, 1)
         livello = Display.Text.Length
 
         graphSpace = PicLevel.CreateGraphics
@@ -90,6 +91,7 @@ Public Class Form4
         ' gauge.
         Dim myBrush As New System.Drawing.Drawing2D.LinearGradientBrush(Pstart, Pend, Color.Red, Color.LightSalmon)
         graphSpace.FillRectangle(myBrush, Area)
+        myBrush.Dispose()
         graphSpace.Dispose()
 
         Select Case MyRand.Next(3)
@@ -128,7 +130,9 @@ Public Class Form4
             Graph = Panel3.CreateGraphics
             Dim NomeMappa As String = App_Path & "Files\Images\Max_Appr.png"
             Dim Rect As New RectangleF(0, 0, 300, 300)
-            Graph.DrawImage(Image.FromStream(IO.File.OpenRead(NomeMappa)), Rect)
+            Using Flusso As IO.Stream = IO.File.OpenRead(NomeMappa), Mappa As Image = Image.FromStream(Flusso)
+                Graph.DrawImage(Mappa, Rect)
+            End Using
             Graph.Dispose()
         End If
 
@@ -158,6 +162,7 @@ Public Class Form4
         Graphic.DrawString(My_Text, Left_Font, Black_Brush, x + 1, y + 1)
         Graphic.DrawString(My_Text, Left_Font, White_Brush, x, y)
 
+        Left_Font.Dispose()
         Graphic.Dispose()
     End Sub
 

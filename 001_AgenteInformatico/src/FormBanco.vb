@@ -46,6 +46,7 @@ Public Class FormBanco
     Private Sub NuovaPartita()
         Dim g As Graphics = PicLevel.CreateGraphics
         g.Clear(PicLevel.BackColor)
+        g.Dispose()
 
         errate = 0
         esatte = 0
@@ -76,6 +77,9 @@ Public Class FormBanco
                         & System.Environment.NewLine _
                         & System.Environment.NewLine _
                         & "Exception: " & exp.Message)
+            ' Without the objects and their prices there is nothing to buy, so the form closes.
+            Close()
+            Exit Sub
         Finally
             If Not strmRdr Is Nothing Then
                 strmRdr.Close()
@@ -165,7 +169,9 @@ Public Class FormBanco
             g = Panel3.CreateGraphics
             Dim P1 As String = App_Path & "Files\Images\Max_Appr.png"
             Dim rec1 As New RectangleF(0, 0, 300, 300)
-            g.DrawImage(Image.FromStream(IO.File.OpenRead(P1)), rec1)
+            Using Flusso As IO.Stream = IO.File.OpenRead(P1), Premio As Image = Image.FromStream(Flusso)
+                g.DrawImage(Premio, rec1)
+            End Using
             g.Dispose()
             Approved(1) = True
             Dim f As New FrmMain
@@ -200,6 +206,8 @@ Public Class FormBanco
             Dim M_Font As Font = New Font("Comics Sans MS", 18, FontStyle.Italic, GraphicsUnit.Point)
             gr.DrawString(Price.ToString & " §", M_Font, _
                                                        Brushes.Blue, PicPrice.Width \ 2 - 30, PicPrice.Height \ 2 - 15)
+            M_Font.Dispose()
+            gr.Dispose()
             nuovo = False
             Button2.Text = "Verifica"
             Button2.Refresh()
@@ -232,6 +240,8 @@ Public Class FormBanco
                         New Point(0, PicLevel.Height), New Point(0, 0), _
                         Color.Blue, Color.Cyan)
             gg.FillRectangle(G1, rec1)
+            G1.Dispose()
+            gg.Dispose()
             ' Only a correct answer lets the next click pick a new item; after a wrong one the
             ' same price stays.
             nuovo = True
@@ -299,6 +309,7 @@ Public Class FormBanco
         Dim g As Graphics = PictDest.CreateGraphics
 
         g.DrawImage(img(cont), rec(cont))
+        g.Dispose()
         gia_fatto(j) = True
 
         cont = cont + 1

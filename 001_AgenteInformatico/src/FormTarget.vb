@@ -92,7 +92,7 @@ Partial Public Class FormTarget
                 ' Each pick must find an unused index. If Target offers fewer than eight usable
                 ' entries, this loop never ends.
                 Do
-                    NumRandom = MyRand.Next(Target.Length - 1)
+                    NumRandom = MyRand.Next(Target.Length)
                 Loop While UsedNum(NumRandom) = 1
                 UsedNum(NumRandom) = 1
                 ' This runs on the UI thread, so the list is refreshed by hand. Items appear about
@@ -139,7 +139,9 @@ Partial Public Class FormTarget
                     Obiettivi = Obiettivi & SelStr & Chr(13) & Chr(10)
                     Dim g As Graphics = Panel1.CreateGraphics
                     g.Clear(Panel1.BackColor)
-                    g.DrawString(Obiettivi, New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Point), Brushes.Blue, 5, 15)
+                    Using Carattere As New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Point)
+                        g.DrawString(Obiettivi, Carattere, Brushes.Blue, 5, 15)
+                    End Using
                     g.Dispose()
                     esatto += 1
                     Dim wavRis As WinRes
@@ -154,6 +156,7 @@ Partial Public Class FormTarget
                     g = PicLevel.CreateGraphics
                     Dim sfumat As New LinearGradientBrush(New Point(0, PicLevel.Width), New Point(0, 0), Color.Red, Color.LightSalmon)
                     g.FillRectangle(sfumat, rect)
+                    sfumat.Dispose()
                     g.Dispose()
                     nuevo = True
                     Button1.Text = "NUOVO"
@@ -204,7 +207,9 @@ Partial Public Class FormTarget
                             Dim g As Graphics = Panel3.CreateGraphics
                             Dim intsingle As String = App_Path & "Files\Images\Max_Appr.png"
                             Dim rectang As New RectangleF(0, 0, 230, 230)
-                            g.DrawImage(Image.FromStream(IO.File.OpenRead(intsingle)), rectang)
+                            Using Flusso As Stream = IO.File.OpenRead(intsingle), Premio As Image = Image.FromStream(Flusso)
+                                g.DrawImage(Premio, rectang)
+                            End Using
                             g.Dispose()
                             Approved(0) = True
                             Dim prova As FrmMain = New FrmMain
@@ -227,7 +232,9 @@ Partial Public Class FormTarget
                             Dim g As Graphics = Panel3.CreateGraphics
                             Dim intsingle As String = App_Path & "Files\Images\Max_Appr.png"
                             Dim rectang As New RectangleF(0, 0, 230, 230)
-                            g.DrawImage(Image.FromStream(IO.File.OpenRead(intsingle)), rectang)
+                            Using Flusso As Stream = IO.File.OpenRead(intsingle), Premio As Image = Image.FromStream(Flusso)
+                                g.DrawImage(Premio, rectang)
+                            End Using
                             g.Dispose()
                             Approved(0) = True
                             Dim prova As FrmMain = New FrmMain
@@ -269,9 +276,11 @@ Partial Public Class FormTarget
         Dim TBegin As StreamReader
         TBegin = New StreamReader(startPath)
         AllText = TBegin.ReadToEnd()
-        ' Split() with no arguments breaks on every whitespace character. Each word becomes its
-        ' own entry, and adjacent separators give empty entries.
-        Target = AllText.Split()
+        TBegin.Close()
+        ' With no separators Split breaks on every whitespace character. Each word becomes its
+        ' own entry, and the empty entries that adjacent separators or a final line break give
+        ' are dropped.
+        Target = AllText.Split(New Char() {}, StringSplitOptions.RemoveEmptyEntries)
 
         Me.PicTablets.Hide()
         Me.ListBox1.Hide()
@@ -371,7 +380,8 @@ Partial Public Class FormTarget
     End Sub
 
     Private Sub ListBox1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.MouseLeave
-        Button1.Enabled = True
+        ' Once all eight targets are found the button stays off until a new game.
+        Button1.Enabled = esatto < 8
     End Sub
 
     Private Sub Nuovogioco()
@@ -382,11 +392,15 @@ Partial Public Class FormTarget
         errato = 0
         Dim g As Graphics = PicLevel.CreateGraphics
         g.Clear(Me.PicLevel.BackColor)
+        g.Dispose()
         Button1.Enabled = True
         Button1.Text = "NUOVO"
+        ' Once the list is filled, the button labelled NUOVO issues the first target of the game.
+        If startBool Then nuevo = True
         Obiettivi = ""
         Dim g1 As Graphics = Panel1.CreateGraphics
         g1.Clear(Panel1.BackColor)
+        g1.Dispose()
 
     End Sub
 

@@ -207,28 +207,36 @@ Partial Public Class FrmMain
         ' top-left corner, over the button image, on every repaint.
         If Approved(0) Then
             Dim strPath As String = App_Path & "Files\Images\approved.png"
-            e.Graphics.DrawImage(Image.FromStream(IO.File.OpenRead(strPath)), New PointF(5, 5))
+            Using Flusso As Stream = File.OpenRead(strPath), Immagine As Image = Image.FromStream(Flusso)
+                e.Graphics.DrawImage(Immagine, New PointF(5, 5))
+            End Using
         End If
     End Sub
 
     Private Sub Button2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Button2.Paint
         If Approved(1) Then
             Dim strPath As String = App_Path & "Files\Images\approved.png"
-            e.Graphics.DrawImage(Image.FromStream(IO.File.OpenRead(strPath)), New PointF(5, 5))
+            Using Flusso As Stream = File.OpenRead(strPath), Immagine As Image = Image.FromStream(Flusso)
+                e.Graphics.DrawImage(Immagine, New PointF(5, 5))
+            End Using
         End If
     End Sub
 
     Private Sub Button3_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Button3.Paint
         If Approved(2) Then
             Dim strPath As String = App_Path & "Files\Images\approved.png"
-            e.Graphics.DrawImage(Image.FromStream(IO.File.OpenRead(strPath)), New PointF(5, 5))
+            Using Flusso As Stream = File.OpenRead(strPath), Immagine As Image = Image.FromStream(Flusso)
+                e.Graphics.DrawImage(Immagine, New PointF(5, 5))
+            End Using
         End If
     End Sub
 
     Private Sub Button4_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Button4.Paint
         If Approved(3) Then
             Dim strPath As String = App_Path & "Files\Images\approved.png"
-            e.Graphics.DrawImage(Image.FromStream(IO.File.OpenRead(strPath)), New PointF(5, 5))
+            Using Flusso As Stream = File.OpenRead(strPath), Immagine As Image = Image.FromStream(Flusso)
+                e.Graphics.DrawImage(Immagine, New PointF(5, 5))
+            End Using
         End If
     End Sub
 
