@@ -40,7 +40,9 @@ Partial Public Class FrmCifra
                 Application.DoEvents()
             End With
             Dim g As Graphics = Panel3.CreateGraphics
-            g.DrawImage(Image.FromStream(File.OpenRead(App_Path & "Files\Images\Max_Appr.png")), New RectangleF(0, 0, 230, 230))
+            Using Flusso As Stream = File.OpenRead(App_Path & "Files\Images\Max_Appr.png"), Premio As Image = Image.FromStream(Flusso)
+                g.DrawImage(Premio, New RectangleF(0, 0, 230, 230))
+            End Using
             g.Dispose()
         Else
             wavRes.PlaySoundFile(App_Path & "Files\Sounds\Male\M_" & MyRand.Next(1, 6).ToString & ".wav")
