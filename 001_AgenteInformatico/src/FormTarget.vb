@@ -111,7 +111,7 @@ Partial Public Class FormTarget
                 End If
                 If i = 7 Then
                     PicTablets.Show()
-                    M_String = "Il Display ti mostra il numero dell'obiettivo." & Chr(13) & Chr(10) & "Selezionalo e poi conferma ..."
+                    M_String = "Il Display ti mostra il numero dell'obiettivo." & vbCrLf & "Selezionalo e poi conferma ..."
                     MonitorLbl.Text = M_String
                     MonitorLbl.Refresh()
                 End If
@@ -136,7 +136,7 @@ Partial Public Class FormTarget
                     SelStr = Mid$(SelStr, 3)
                     ' Obiettivi keeps every target found so far. Text drawn with CreateGraphics is
                     ' lost whenever Panel1 repaints, so the whole list is redrawn each time.
-                    Obiettivi = Obiettivi & SelStr & Chr(13) & Chr(10)
+                    Obiettivi = Obiettivi & SelStr & vbCrLf
                     Dim g As Graphics = Panel1.CreateGraphics
                     g.Clear(Panel1.BackColor)
                     Using Carattere As New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Point)
@@ -412,21 +412,21 @@ Partial Public Class FormTarget
     Private Sub CreaReport()
         ' InputBox returns an empty string on Cancel, not the default "Anonimo".
         Nome_Alunno = InputBox("Scrivi nome e cognome", "Come ti chiami?", "Anonimo")
-        Report = "Report sul Test -BitLandia * Target - eseguito da " & Norm_Name(Nome_Alunno) & "." & Chr(13) & Chr(10)
-        Report = Report & Chr(13) & Chr(10) 'due accapo
-        Report = Report & "Numero degli obiettivi raggiunti: " & esatto.ToString & "." & Chr(13) & Chr(10)
-        Report = Report & Chr(13) & Chr(10) 'due accapo
-        Report = Report & Chr(13) & Chr(10) 'doppio accapo
+        Report = "Report sul Test -BitLandia * Target - eseguito da " & Norm_Name(Nome_Alunno) & "." & vbCrLf
+        Report = Report & vbCrLf 'due accapo
+        Report = Report & "Numero degli obiettivi raggiunti: " & esatto.ToString & "." & vbCrLf
+        Report = Report & vbCrLf 'due accapo
+        Report = Report & vbCrLf 'doppio accapo
         If errato > 0 Then
             Report = Report & Norm_Name(Nome_Alunno) & " ha commesso " & errato.ToString & " errori."
         Else
-            Report = Report & Norm_Name(Nome_Alunno) & " non ha commesso alcun errore!" & Chr(13) & Chr(10)
+            Report = Report & Norm_Name(Nome_Alunno) & " non ha commesso alcun errore!" & vbCrLf
 
         End If
 
         ' GenReport collects every report of the session, but only the latest Report is written to
         ' the file.
-        GenReport = GenReport & Chr(13) & Chr(10) & Report & Chr(13) & Chr(10)
+        GenReport = GenReport & vbCrLf & Report & vbCrLf
         SalvaReport()
     End Sub
     Private Sub SalvaReport()
@@ -449,7 +449,7 @@ Partial Public Class FormTarget
             repo.Flush()
 
         Catch ex As Exception
-            MsgBox("File could not be created or written to." & Chr(13) & Chr(10) & "Please verify that the filename is correct, and that you have write permissions for the desired directory." & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Exception: " & ex.Message)
+            MsgBox("File could not be created or written to." & vbCrLf & "Please verify that the filename is correct, and that you have write permissions for the desired directory." & vbCrLf & vbCrLf & "Exception: " & ex.Message)
         Finally
             ' repo stays Nothing when CreateText throws, so it is checked before Close.
             If Not (repo Is Nothing) Then
