@@ -68,8 +68,8 @@ Public Class Form4
         Dim MyWav As New WinRes
         Dim Messaggio As String
 
-        Dim frankie As String = App_Path & "Files\Sounds\ping3.wav"
-        MyWav.PlaySoundFile(frankie)
+        Dim WavFile As String = App_Path & "Files\Sounds\ping3.wav"
+        MyWav.PlaySoundFile(WavFile)
 
         Dim graphSpace As Graphics
         Display.Text += CharAsci.Text
@@ -112,8 +112,8 @@ Public Class Form4
             Dim MyMain As New FrmMain
             MyMain.Button3.Invalidate()
             Nuovo_Gioco = True
-            frankie = App_Path & "Files\Sounds\Bene\B_4.wav"
-            MyWav.PlaySoundFile(frankie)
+            WavFile = App_Path & "Files\Sounds\Bene\B_4.wav"
+            MyWav.PlaySoundFile(WavFile)
             ' This blocks the UI thread for 2.5 seconds before the reward picture is drawn.
             System.Threading.Thread.Sleep(2500)
 
@@ -172,8 +172,8 @@ Public Class Form4
                  MsgBoxStyle.OKCancel, "Attenzione!") = MsgBoxResult.OK Then
 
             Dim mywav As New WinRes
-            Dim frankie As String = App_Path & "Files\Sounds\laser.wav"
-            mywav.PlaySoundFile(frankie)
+            Dim WavFile As String = App_Path & "Files\Sounds\laser.wav"
+            mywav.PlaySoundFile(WavFile)
             Display.ResetText()
             Emboss(Display.Text)
 
@@ -185,8 +185,8 @@ Public Class Form4
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Dim mywav As New WinRes
-        Dim frankie As String = App_Path & "Files\Sounds\laser.wav"
-        mywav.PlaySoundFile(frankie)
+        Dim WavFile As String = App_Path & "Files\Sounds\laser.wav"
+        mywav.PlaySoundFile(WavFile)
         ' An empty display is left as it is, so Mid always gets a length of at least zero.
         If Display.Text.Length > 0 Then
             Display.Text = Mid(Display.Text, 1, Display.Text.Length - 1)

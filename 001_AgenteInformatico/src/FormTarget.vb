@@ -189,10 +189,10 @@ Partial Public Class FormTarget
                         Case 0
                             M_String = "Complimenti, hai superato la prova da vero campione!"
                             MonitorLbl.Text = M_String
-                            Dim wavsine As WinRes
-                            wavsine = New WinRes
+                            Dim wavRes As WinRes
+                            wavRes = New WinRes
                             Dim wavfile As String = App_Path & "Files\Sounds\Bene\B_4.wav"
-                            wavsine.PlaySoundFile(wavfile)
+                            wavRes.PlaySoundFile(wavfile)
                             System.Threading.Thread.Sleep(2500)
                             With Panel3
                                 .Location = New Point(10, 10)
@@ -205,9 +205,9 @@ Partial Public Class FormTarget
                             ' fits. Like all CreateGraphics drawing, it disappears on the next
                             ' repaint.
                             Dim g As Graphics = Panel3.CreateGraphics
-                            Dim intsingle As String = App_Path & "Files\Images\Max_Appr.png"
+                            Dim strPath As String = App_Path & "Files\Images\Max_Appr.png"
                             Dim rectang As New RectangleF(0, 0, 230, 230)
-                            Using Flusso As Stream = IO.File.OpenRead(intsingle), Premio As Image = Image.FromStream(Flusso)
+                            Using Flusso As Stream = IO.File.OpenRead(strPath), Premio As Image = Image.FromStream(Flusso)
                                 g.DrawImage(Premio, rectang)
                             End Using
                             g.Dispose()
@@ -217,10 +217,10 @@ Partial Public Class FormTarget
                         Case 1
                             M_String = "Hai superato la prova con qualche incertezza!"
                             MonitorLbl.Text = M_String
-                            Dim wavsine As WinRes
-                            wavsine = New WinRes
+                            Dim wavRes As WinRes
+                            wavRes = New WinRes
                             Dim wavfile As String = App_Path & "Files\Sounds\Bene\B_4.wav"
-                            wavsine.PlaySoundFile(wavfile)
+                            wavRes.PlaySoundFile(wavfile)
                             System.Threading.Thread.Sleep(2500)
                             With Panel3
                                 .Location = New Point(0, 0)
@@ -230,9 +230,9 @@ Partial Public Class FormTarget
                                 Application.DoEvents()
                             End With
                             Dim g As Graphics = Panel3.CreateGraphics
-                            Dim intsingle As String = App_Path & "Files\Images\Max_Appr.png"
+                            Dim strPath As String = App_Path & "Files\Images\Max_Appr.png"
                             Dim rectang As New RectangleF(0, 0, 230, 230)
-                            Using Flusso As Stream = IO.File.OpenRead(intsingle), Premio As Image = Image.FromStream(Flusso)
+                            Using Flusso As Stream = IO.File.OpenRead(strPath), Premio As Image = Image.FromStream(Flusso)
                                 g.DrawImage(Premio, rectang)
                             End Using
                             g.Dispose()

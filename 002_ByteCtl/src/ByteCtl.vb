@@ -76,8 +76,8 @@ Public Class ByteCtl
     ''' Timer1 tick rebuilds it from acceso.
     ''' </summary>
     Public Sub DaiByte(ByVal num As Short)
-        Dim causa_int As Integer
-        causa_int = 0
+        Dim num_bit As Integer
+        num_bit = 0
         Acceso0.Visible = False
         Acceso1.Visible = False
         Acceso2.Visible = False
@@ -101,7 +101,7 @@ Public Class ByteCtl
         ' light no lamp and stop, because a negative Mod 2 is never 1 and a negative quotient ends
         ' the loop.
         If num <= 255 Then
-            ' Each pass takes the lowest bit of num and lights lamp causa_int, then halves num.
+            ' Each pass takes the lowest bit of num and lights lamp num_bit, then halves num.
             ' For 6: 6 is even, so lamp 0 stays off; 3 lights lamp 1; 1 lights lamp 2; num reaches
             ' 0 and the loop ends. Lamps 1 and 2 give 2 + 4 = 6.
             Do
@@ -109,7 +109,7 @@ Public Class ByteCtl
 
 
                 If (CompuNum Mod 2) = 1 Then
-                    Select Case causa_int
+                    Select Case num_bit
                         Case 0
                             Spento0.Visible = False
                             Acceso0.Visible = True
@@ -149,7 +149,7 @@ Public Class ByteCtl
                    
                 End If
                 num = CompuNum \ 2
-                causa_int = causa_int + 1
+                num_bit = num_bit + 1
             Loop While num >= 1
 
         End If
