@@ -58,7 +58,7 @@ Public Class FormBanco
         nuovo = True
 
     End Sub
-    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormBanco_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim s As String
         Dim strmRdr As System.IO.StreamReader
         starting = True

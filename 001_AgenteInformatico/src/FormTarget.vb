@@ -269,7 +269,7 @@ Partial Public Class FormTarget
         End If
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormTarget_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DaiNuovoBool = True
         Dim startPath As String = App_Path & "Files\Targets.txt"
         Dim AllText As String
