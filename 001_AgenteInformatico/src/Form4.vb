@@ -232,12 +232,8 @@ Public Class Form4
     Dim Report, GenReport, RepoFile As String
 
     Private Sub CreaReport()
-        Dim s As String
-
-        s = "Report sul Test -BitLandia * Tastiera - eseguito da " & _
-                Norm_Name(Nome_Alunno) & "."
-
-        Report = s & vbCrLf
+        Report = "Report sul Test -BitLandia * Tastiera - eseguito da " & _
+                Norm_Name(Nome_Alunno) & "." & vbCrLf
 
         Report &= vbCrLf
 

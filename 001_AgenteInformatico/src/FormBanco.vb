@@ -285,7 +285,7 @@ Public Class FormBanco
         TuoPrezzo = TuoPrezzo + Valore_Banconota
 
         Dim x As PictureBox
-        x = CType(sender, PictureBox)
+        x = sender
         img(cont) = x.Image
 
         Dim k, j1, l As Integer

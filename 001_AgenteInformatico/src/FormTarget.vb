@@ -130,7 +130,7 @@ Partial Public Class FormTarget
                 ' The right answer is the row whose index equals NumTarget. Rows were added in
                 ' order 0 to 7, so the index matches the number before the dash.
                 If ListBox1.SelectedIndex = NumTarget Then
-                    SelStr = CStr(ListBox1.SelectedItem)
+                    SelStr = ListBox1.SelectedItem
                     ' Drops the "n-" prefix, for example "5-X" becomes "X". This relies on the
                     ' prefix always being one digit and a dash.
                     SelStr = Mid$(SelStr, 3)
